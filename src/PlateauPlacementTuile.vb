@@ -13,7 +13,7 @@ Public Class PlateauPlacementTuile
             ' DoDragDrop blocks until the drop finishes, and the target's DragDrop runs inside it.
             ' The source image is cleared only when a target accepted the move, so a refused drag
             ' leaves the tile where it was.
-            Dim moved = pic.DoDragDrop(pic.Image, DragDropEffects.Move)
+            Dim moved = pic.DoDragDrop(New DataObject(DataFormats.Bitmap, pic.Image), DragDropEffects.Move)
             If moved <> DragDropEffects.None Then
                 pic.Image = Nothing
             End If

@@ -15,7 +15,7 @@ Public Class PlateauPlacerFantome
         If e.Button = MouseButtons.Left And pic.Image IsNot Nothing Then
             ' DoDragDrop returns the effect; And with True (-1) keeps it, so Move (2) gives 2,
             ' which counts as True and clears the source, and None (0) gives 0 and leaves it.
-            If pic.DoDragDrop(pic.Image, DragDropEffects.Move) And pic.Image IsNot Nothing Then pic.Image = Nothing
+            If pic.DoDragDrop(New DataObject(DataFormats.Bitmap, pic.Image), DragDropEffects.Move) And pic.Image IsNot Nothing Then pic.Image = Nothing
         End If
     End Sub
 

@@ -328,6 +328,12 @@ Public Class PlateauTuilesDetruites
         lbl_joueur.Text = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Nom
         lbl_score.Text = Rôle_joueur1.PhSociety.Score * 1000
         lbl_FantomeTrouvé.Text = Rôle_joueur1.PhSociety.FantomTrouvé
+        ' A revealed ghost's picture moves onto its tile, so its Tag "0" makes later clicks there
+        ' ignored, like on a destroyed tile.
+        picFantomeBlanc.Image.Tag = 0
+        picFantomeBleu.Image.Tag = 0
+        picFantomeRouge.Image.Tag = 0
+        picFantomeVert.Image.Tag = 0
     End Sub
 
     ''' <summary>

@@ -30,7 +30,8 @@ Public Class Rôle_joueur_3
             ' The two player-count flags are tested separately. This path always ends by opening
             ' the fourth player's screen.
             If ChoixNbJ.Choix4J = True Then
-                ' Player 3's role is only recorded here when players 1 and 2 chose opposite roles.
+                ' When players 1 and 2 share a role, player 3 can only take the other one: the first
+                ' object of that team.
                 If Rôle_joueur1.optChasseur.Checked = True Then
                     If Rôle_joueur_2.optFantome.Checked = True Then
                         If optChasseur.Checked = True Then
@@ -48,6 +49,10 @@ Public Class Rôle_joueur_3
                                 Rôle_joueur1.PhSociety.ListeJoueur.Add(Rôle_joueur1.fantome2)
                             End If
                         End If
+                    Else
+                        Rôle_joueur1.fantome1.Nom = "joueur3"
+                        Rôle_joueur1.PhSociety.ListeFantome.Add(Rôle_joueur1.fantome1)
+                        Rôle_joueur1.PhSociety.ListeJoueur.Add(Rôle_joueur1.fantome1)
                     End If
                 End If
                 If Rôle_joueur1.optFantome.Checked = True Then
@@ -65,6 +70,10 @@ Public Class Rôle_joueur_3
                                 Rôle_joueur1.PhSociety.ListeJoueur.Add(Rôle_joueur1.chasseur2)
                             End If
                         End If
+                    Else
+                        Rôle_joueur1.chasseur1.Nom = "joueur3"
+                        Rôle_joueur1.PhSociety.ListeChasseur.Add(Rôle_joueur1.chasseur1)
+                        Rôle_joueur1.PhSociety.ListeJoueur.Add(Rôle_joueur1.chasseur1)
                     End If
                 End If
                 Role_joueur_4.Show()

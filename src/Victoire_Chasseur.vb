@@ -26,6 +26,7 @@ Friend Class Victoire_Chasseur
         Rôle_joueur1.Close()
         Rôle_joueur_2.Close()
         Rôle_joueur_3.Close()
+        Role_joueur_4.Close()
         Me.Close()
         Main.Visible = True
     End Sub

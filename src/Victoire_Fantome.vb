@@ -22,6 +22,7 @@ Friend Class Victoire_Fantome
         Rôle_joueur1.Close()
         Rôle_joueur_2.Close()
         Rôle_joueur_3.Close()
+        Role_joueur_4.Close()
         Me.Close()
         ' The main menu is brought back by setting Visible, not reopened with Show.
         Main.Visible = True
