@@ -110,6 +110,7 @@ Friend Module Ecran
 
     ''' <summary>
     ''' Fait l'action et rend le texte de la boîte de message qu'elle ouvre, après l'avoir fermée.
+    ''' Sous Mono, la boîte est un des Application.OpenForms et garde son texte dans msgbox_text.
     ''' </summary>
     Friend Function Message(action As Action) As String
         Dim texte As String = Nothing
@@ -209,14 +210,27 @@ Friend Module Ecran
     End Sub
 
     ''' <summary>
+    ''' Depuis le menu jusqu'au placement des pièces, les couleurs prises dans l'ordre vert, rouge,
+    ''' bleu, gris : pour les joueurs, puis à 3 ou 4 joueurs pour les fantômes.
+    ''' </summary>
+    Friend Sub JusquAuxTuiles(roles As String)
+        ChoisirRoles(roles)
+        ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
+        If roles.Length > 2 Then ChoisirCouleurs(Programme.Forms.ChoixCouleurFantome, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
+    End Sub
+
+    Friend Sub JusquAuxFantomes(roles As String)
+        JusquAuxTuiles(roles)
+        PlacerTuiles(36)
+        Programme.Forms.PlateauPlacementTuile.cmdValider.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Une partie à deux jusqu'au plateau de destruction : joueur1 chasseur (vert, rouge), joueur2
     ''' fantôme (bleu, gris). Les fantômes V, B, R et G se cachent en 00, 01, 30 et 31.
     ''' </summary>
     Friend Sub PartieADeux()
-        ChoisirRoles("CF")
-        ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
-        PlacerTuiles(36)
-        Programme.Forms.PlateauPlacementTuile.cmdValider.PerformClick()
+        JusquAuxFantomes("CF")
         PlacerFantomes()
     End Sub
 

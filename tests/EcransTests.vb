@@ -73,7 +73,7 @@ Public Class EcransTests
                      Assert.True(f.Main.Visible)
                      ChoisirRoles("FCF")
                      Assert.False(f.Rôle_joueur_3.optChasseur.Enabled)
-                     Assert.True(Programme.Forms.ChoixCouleur.Visible)
+                     Assert.True(f.ChoixCouleur.Visible)
                      Assert.Equal({"joueur1", "joueur2", "joueur3", "joueur2"}, Jeu.ListeJoueur.Select(Function(j) j.Nom))
                      Assert.Equal({"joueur2"}, Jeu.ListeChasseur.Select(Function(j) j.Nom))
                      Assert.Equal({"joueur1", "joueur3"}, Jeu.ListeFantome.Select(Function(j) j.Nom))
@@ -151,8 +151,7 @@ Public Class EcransTests
     <Fact>
     Public Sub PlacementTuiles_ChacunSaCouleurPuisValider()
         Executer(Sub()
-                     ChoisirRoles("CF")
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
+                     JusquAuxTuiles("CF")
                      Dim plateau = Programme.Forms.PlateauPlacementTuile
                      Assert.Equal("joueur1", plateau.lbl_joueur.Text)
                      PlacerTuiles(1)
@@ -171,8 +170,7 @@ Public Class EcransTests
     <Fact>
     Public Sub ValiderAvantToutesLesTuiles_Erreur()
         Executer(Sub()
-                     ChoisirRoles("CF")
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
+                     JusquAuxTuiles("CF")
                      PlacerTuiles(35)
                      Dim plateau = Programme.Forms.PlateauPlacementTuile
                      Assert.Equal("Veuillez placer toutes les tuiles", Message(AddressOf plateau.cmdValider.PerformClick))
@@ -183,10 +181,7 @@ Public Class EcransTests
     <Fact>
     Public Sub PlacementFantomes_SurUnePieceDeLeurCouleur()
         Executer(Sub()
-                     ChoisirRoles("CF")
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.Firebrick, Color.CornflowerBlue, Color.DarkGray)
-                     PlacerTuiles(36)
-                     Programme.Forms.PlateauPlacementTuile.cmdValider.PerformClick()
+                     JusquAuxFantomes("CF")
                      Dim plateau = Programme.Forms.PlateauPlacerFantome
                      Declencher(plateau.picFantomeVert, "MouseDown", Gauche)
                      Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox2, New DataObject(DataFormats.Bitmap, plateau.picFantomeVert.Image)))
@@ -201,15 +196,11 @@ Public Class EcransTests
     <Fact>
     Public Sub PlacementFantomes_QuatreJoueurs_ChacunSesFantomesATourDeRole()
         Executer(Sub()
-                     ChoisirRoles("CFCF")
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.CornflowerBlue, Color.Firebrick, Color.DarkGray)
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleurFantome, Color.SeaGreen, Color.CornflowerBlue, Color.Firebrick, Color.DarkGray)
-                     PlacerTuiles(36)
-                     Programme.Forms.PlateauPlacementTuile.cmdValider.PerformClick()
+                     JusquAuxFantomes("CFCF")
                      Dim plateau = Programme.Forms.PlateauPlacerFantome
                      Assert.Equal("joueur2", plateau.lbl_joueur.Text)
-                     Declencher(plateau.picFantomeRouge, "MouseDown", Gauche)
-                     Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox8, New DataObject(DataFormats.Bitmap, plateau.picFantomeRouge.Image)))
+                     Declencher(plateau.picFantomeBleu, "MouseDown", Gauche)
+                     Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox8, New DataObject(DataFormats.Bitmap, plateau.picFantomeBleu.Image)))
                      PlacerFantomes()
                      Assert.True(Programme.Forms.PlateauTuilesDetruites.Visible)
                  End Sub)
@@ -300,13 +291,9 @@ Public Class EcransTests
     <Fact>
     Public Sub QuatreJoueurs_FantomeSorti_SonTourPasse_Victoire45_RolesNeufsEnsuite()
         Executer(Sub()
-                     ChoisirRoles("CFCF")
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleur, Color.SeaGreen, Color.CornflowerBlue, Color.Firebrick, Color.DarkGray)
-                     ChoisirCouleurs(Programme.Forms.ChoixCouleurFantome, Color.SeaGreen, Color.CornflowerBlue, Color.Firebrick, Color.DarkGray)
-                     PlacerTuiles(36)
-                     Programme.Forms.PlateauPlacementTuile.cmdValider.PerformClick()
+                     JusquAuxFantomes("CFCF")
                      PlacerFantomes()
-                     ' V et B (joueur2) en 00 et 01, R et G (joueur4) en 02 et 03.
+                     ' V et R (joueur2) en 00 et 01, B et G (joueur4) en 02 et 03.
                      Dim plateau = Programme.Forms.PlateauTuilesDetruites
                      Cliquer(1, 0)
                      Cliquer(0, 0)
