@@ -12,6 +12,10 @@ Public Class Rôle_joueur1
 
     Private Sub cmdMenu_Click(sender As Object, e As EventArgs) Handles cmdMenu.Click
         Me.Close()
+        ChoixNbJ.Close()
+        Rôle_joueur_2.Close()
+        Rôle_joueur_3.Close()
+        Role_joueur_4.Close()
         Main.Visible = True
     End Sub
 

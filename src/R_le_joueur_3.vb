@@ -1,6 +1,10 @@
 Public Class Rôle_joueur_3
     Private Sub cmdMenu_Click(sender As Object, e As EventArgs) Handles cmdMenu.Click
         Me.Close()
+        ChoixNbJ.Close()
+        Rôle_joueur1.Close()
+        Rôle_joueur_2.Close()
+        Role_joueur_4.Close()
         Main.Visible = True
     End Sub
 

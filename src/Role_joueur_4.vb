@@ -2,6 +2,10 @@ Public Class Role_joueur_4
 
     Private Sub cmdMenu_Click(sender As Object, e As EventArgs) Handles cmdMenu.Click
         Me.Close()
+        ChoixNbJ.Close()
+        Rôle_joueur1.Close()
+        Rôle_joueur_2.Close()
+        Rôle_joueur_3.Close()
         Main.Visible = True
     End Sub
 

@@ -109,6 +109,19 @@ Public Class EcransTests
     End Sub
 
     <Fact>
+    Public Sub MenuDUnEcranDeRole_LaPartieSuivanteRepartDeZero()
+        Executer(Sub()
+                     ChoisirRoles("C", 4)
+                     Programme.Forms.Rôle_joueur_2.cmdMenu.PerformClick()
+                     Assert.True(Programme.Forms.Main.Visible)
+                     ChoisirRoles("CF")
+                     Assert.Equal({"joueur1", "joueur2"}, Jeu.ListeJoueur.Select(Function(j) j.Nom))
+                     Dim choix = Programme.Forms.ChoixNbJ
+                     Assert.Equal({True, False, False}, {choix.Choix2J, choix.Choix3J, choix.Choix4J})
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CouleursJoueurs_DeuxJoueurs()
         Executer(Sub()
                      ChoisirRoles("FC")
