@@ -24,13 +24,13 @@ Public Class PlateauPlacementTuile
         ' A player with a second colour may place tiles of either colour. Only the first character
         ' of each colour is compared.
         If String.IsNullOrEmpty(Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur2) Then
-            If e.Data.GetDataPresent(DataFormats.Bitmap) And CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur.Substring(0, 1) Then
+            If e.Data.GetDataPresent(DataFormats.Bitmap) AndAlso CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur.Substring(0, 1) Then
                 e.Effect = DragDropEffects.Move
             Else
                 e.Effect = DragDropEffects.None
             End If
         Else
-            If e.Data.GetDataPresent(DataFormats.Bitmap) And (CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur.Substring(0, 1) Or CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur2.Substring(0, 1)) Then
+            If e.Data.GetDataPresent(DataFormats.Bitmap) AndAlso (CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur.Substring(0, 1) Or CouleurTuile.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeJoueur(joueur).Couleur2.Substring(0, 1)) Then
                 e.Effect = DragDropEffects.Move
             Else
                 e.Effect = DragDropEffects.None

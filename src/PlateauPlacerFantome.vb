@@ -25,7 +25,7 @@ Public Class PlateauPlacerFantome
         If ChoixNbJ.Choix2J Then
             ' Only the first letter of each tag is compared, so the one-letter tags set in Load
             ' must stay distinct.
-            If e.Data.GetDataPresent(DataFormats.Bitmap) And pic.Image.Tag.ToString.Substring(0, 1) = Couleurfantome.Substring(0, 1) Then
+            If e.Data.GetDataPresent(DataFormats.Bitmap) AndAlso pic.Image IsNot Nothing AndAlso Couleurfantome IsNot Nothing AndAlso pic.Image.Tag.ToString.Substring(0, 1) = Couleurfantome.Substring(0, 1) Then
                 e.Effect = DragDropEffects.Move
             Else
                 e.Effect = DragDropEffects.None
@@ -33,7 +33,7 @@ Public Class PlateauPlacerFantome
         Else
             ' Besides matching the pressed ghost, the colour must be the first letter of one of
             ' the current player's two colours.
-            If e.Data.GetDataPresent(DataFormats.Bitmap) And pic.Image.Tag.ToString.Substring(0, 1) = Couleurfantome.Substring(0, 1) And (Couleurfantome.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeFantome(joueur).CouleurFantome.Substring(0, 1) Or Couleurfantome.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeFantome(joueur).CouleurFantome2.Substring(0, 1)) Then
+            If e.Data.GetDataPresent(DataFormats.Bitmap) AndAlso pic.Image IsNot Nothing AndAlso Couleurfantome IsNot Nothing AndAlso pic.Image.Tag.ToString.Substring(0, 1) = Couleurfantome.Substring(0, 1) AndAlso (Couleurfantome.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeFantome(joueur).CouleurFantome.Substring(0, 1) Or Couleurfantome.Substring(0, 1) = Rôle_joueur1.PhSociety.ListeFantome(joueur).CouleurFantome2.Substring(0, 1)) Then
                 e.Effect = DragDropEffects.Move
             Else
                 e.Effect = DragDropEffects.None
@@ -52,7 +52,8 @@ Public Class PlateauPlacerFantome
         Dim x As Integer = Int(pic.Tag.ToString().Substring(0, 1))
         Dim y As Integer = Int(pic.Tag.ToString().Substring(1))
         ' The image is set before the check because the tile lookup just below reads its name from
-        ' pic1.Image.Tag; pic1 is the same box as pic.
+        ' pic1.Image.Tag; pic1 is the same box as pic. A refused ghost gives the room its image back.
+        Dim ancienneImage As Image = pic1.Image
         pic1.Image = CType(e.Data.GetData(DataFormats.Bitmap), Image)
         ' The library looks up the tile whose Name equals the one-letter tag set in Load, then
         ' judges the square.
@@ -62,9 +63,13 @@ Public Class PlateauPlacerFantome
             pic.AllowDrop = False
             pic.Image = CType(e.Data.GetData(DataFormats.Bitmap), Image)
             Rôle_joueur1.PhSociety.PlacementTuileFantome(Rôle_joueur1.PhSociety.ListeTuileFantome.Find(Function(x2) x2.Name = pic.Image.Tag.ToString), New Emplacement(New Coordonnee(x, y)))
+        Else
+            ' No move: the ghost stays in its box and the same player drops again.
+            pic1.Image = ancienneImage
+            e.Effect = DragDropEffects.None
+            Exit Sub
         End If
-        ' In four-player mode the turn index flips between 0 and 1 after every drop, whether or
-        ' not the library accepted it.
+        ' In four-player mode the turn index flips between 0 and 1 after every accepted drop.
         If Not ChoixNbJ.Choix2J Then
             joueur += CByte(1)
             If joueur = 2 Then joueur = 0

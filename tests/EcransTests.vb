@@ -196,6 +196,8 @@ Public Class EcransTests
         Executer(Sub()
                      JusquAuxFantomes("CF")
                      Dim plateau = Programme.Forms.PlateauPlacerFantome
+                     ' Un texte glissé d'ailleurs avant tout fantôme pressé n'est pas pris.
+                     Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox2, New DataObject(DataFormats.Text, "V")))
                      Declencher(plateau.picFantomeVert, "MouseDown", Gauche)
                      Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox2, New DataObject(DataFormats.Bitmap, plateau.picFantomeVert.Image)))
                      Assert.Equal("Veuillez placer tous les fantomes", Message(AddressOf plateau.cmdValider.PerformClick))
@@ -212,6 +214,7 @@ Public Class EcransTests
                      JusquAuxFantomes("CFCF")
                      Dim plateau = Programme.Forms.PlateauPlacerFantome
                      Assert.Equal("joueur2", plateau.lbl_joueur.Text)
+                     Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox8, New DataObject(DataFormats.Text, "B")))
                      Declencher(plateau.picFantomeBleu, "MouseDown", Gauche)
                      Assert.Equal(DragDropEffects.None, Deposer(plateau.PictureBox8, New DataObject(DataFormats.Bitmap, plateau.picFantomeBleu.Image)))
                      PlacerFantomes()
@@ -282,6 +285,10 @@ Public Class EcransTests
                      Assert.True(Programme.Forms.Victoire_Fantome.Visible)
                      Programme.Forms.Victoire_Fantome.Btn_quitter.PerformClick()
                      Assert.True(Programme.Forms.Credits.Visible)
+                     ' Menu sur les crédits : la partie suivante repart de zéro.
+                     Programme.Forms.Credits.Btn_menu.PerformClick()
+                     ChoisirRoles("FFC")
+                     Assert.Equal({"joueur1", "joueur2", "joueur3", "joueur3"}, Jeu.ListeJoueur.Select(Function(j) j.Nom))
                  End Sub)
     End Sub
 
