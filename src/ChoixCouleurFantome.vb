@@ -21,7 +21,7 @@ Public Class ChoixCouleurFantome
             ' The source box is emptied only when the drop was accepted; a refused drag leaves it
             ' unchanged.
             If pic.DoDragDrop(pic.BackColor, DragDropEffects.Move) Then
-                pic.BackColor = CType(Nothing, Color)
+                pic.BackColor = Nothing
             End If
         End If
     End Sub

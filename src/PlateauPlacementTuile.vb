@@ -13,8 +13,7 @@ Public Class PlateauPlacementTuile
             ' DoDragDrop blocks until the drop finishes, and the target's DragDrop runs inside it.
             ' The source image is cleared only when a target accepted the move, so a refused drag
             ' leaves the tile where it was.
-            Dim moved = pic.DoDragDrop(New DataObject(DataFormats.Bitmap, pic.Image), DragDropEffects.Move)
-            If moved <> DragDropEffects.None Then
+            If pic.DoDragDrop(New DataObject(DataFormats.Bitmap, pic.Image), DragDropEffects.Move) <> DragDropEffects.None Then
                 pic.Image = Nothing
             End If
         End If
@@ -119,11 +118,11 @@ Public Class PlateauPlacementTuile
         Next
         ' The layout is copied only when all 36 board cells hold an image.
         If b = False Then
-            IHM_Phantom_Society.PlateauPlacerFantome.Show()
+            PlateauPlacerFantome.Show()
             For Each pic As PictureBox In pnlTuilesGauche.Controls
                 ' Images are matched by control Name, so the other screens need board cells with
                 ' the same names.
-                For Each pic2 As PictureBox In IHM_Phantom_Society.PlateauPlacerFantome.pnlTuilesGauche.Controls
+                For Each pic2 As PictureBox In PlateauPlacerFantome.pnlTuilesGauche.Controls
                     If pic2.Name = pic.Name Then
                         pic2.Image = pic.Image
                     End If

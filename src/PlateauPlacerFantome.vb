@@ -46,18 +46,17 @@ Public Class PlateauPlacerFantome
 
         Dim pic As PictureBox
         pic = CType(sender, PictureBox)
-        Dim pic1 As PictureBox = pic
         ' A square's Tag holds two digits: the first gives x and the rest gives y, so Tag "43"
         ' gives x = 4 and y = 3.
         Dim x As Integer = Int(pic.Tag.ToString().Substring(0, 1))
         Dim y As Integer = Int(pic.Tag.ToString().Substring(1))
         ' The image is set before the check because the tile lookup just below reads its name from
-        ' pic1.Image.Tag; pic1 is the same box as pic. A refused ghost gives the room its image back.
-        Dim ancienneImage As Image = pic1.Image
-        pic1.Image = CType(e.Data.GetData(DataFormats.Bitmap), Image)
+        ' pic.Image.Tag. A refused ghost gives the room its image back.
+        Dim ancienneImage As Image = pic.Image
+        pic.Image = CType(e.Data.GetData(DataFormats.Bitmap), Image)
         ' The library looks up the tile whose Name equals the one-letter tag set in Load, then
         ' judges the square.
-        If Rôle_joueur1.PhSociety.VerifTuileFantome(Rôle_joueur1.PhSociety.ListeTuileFantome.Find(Function(x1) x1.Name = pic1.Image.Tag.ToString), New Emplacement(New Coordonnee(x, y))) Then
+        If Rôle_joueur1.PhSociety.VerifTuileFantome(Rôle_joueur1.PhSociety.ListeTuileFantome.Find(Function(x1) x1.Name = pic.Image.Tag.ToString), New Emplacement(New Coordonnee(x, y))) Then
             ' Turning off AllowDrop on an accepted square stops a second ghost being dropped on
             ' it.
             pic.AllowDrop = False
@@ -65,15 +64,15 @@ Public Class PlateauPlacerFantome
             Rôle_joueur1.PhSociety.PlacementTuileFantome(Rôle_joueur1.PhSociety.ListeTuileFantome.Find(Function(x2) x2.Name = pic.Image.Tag.ToString), New Emplacement(New Coordonnee(x, y)))
         Else
             ' No move: the ghost stays in its box and the same player drops again.
-            pic1.Image = ancienneImage
+            pic.Image = ancienneImage
             e.Effect = DragDropEffects.None
             Exit Sub
         End If
         ' In four-player mode the turn index flips between 0 and 1 after every accepted drop.
         If Not ChoixNbJ.Choix2J Then
-            joueur += CByte(1)
+            joueur += 1
             If joueur = 2 Then joueur = 0
-            lbl_joueur.Text = CType(Rôle_joueur1.PhSociety.ListeFantome(joueur), Bibliotheque.Joueur).Nom
+            lbl_joueur.Text = Rôle_joueur1.PhSociety.ListeFantome(joueur).Nom
         End If
     End Sub
 
@@ -91,7 +90,7 @@ Public Class PlateauPlacerFantome
         picFantomeBleu.Image.Tag = "B"
         picFantomeRouge.Image.Tag = "R"
         picFantomeVert.Image.Tag = "V"
-        lbl_joueur.Text = CType(Rôle_joueur1.PhSociety.ListeFantome(joueur), Bibliotheque.Joueur).Nom
+        lbl_joueur.Text = Rôle_joueur1.PhSociety.ListeFantome(joueur).Nom
 
     End Sub
 
