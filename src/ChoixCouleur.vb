@@ -5,7 +5,7 @@
 Public Class ChoixCouleur
 
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ChoixCouleur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If ChoixNbJ.Choix2J = True Then
             Lbl_Joueur2.Text = "Joueur 1"
             Lbl_Joueur3.Text = "Joueur 2"

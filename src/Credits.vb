@@ -21,7 +21,7 @@ Public Class Credits
         Main.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Btn_menu.Click
+    Private Sub Btn_menu_Click(sender As Object, e As EventArgs) Handles Btn_menu.Click
         Main.Visible = True
         Me.Close()
     End Sub
